@@ -90,33 +90,37 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the found record into RichTextBox5: the head word, then each filled field on its own
-    ''' line after its label's caption.
+    ''' line after its label's caption. The italic and bold runs are set once all text is in.
     ''' </summary>
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        Dim Styled As New List(Of Tuple(Of Integer, Integer, FontStyle))
         RichTextBox5.Clear()
-        RichTextBox5.SelectedText = TextBox1.Text
-        Call AddMeaningLine(Label2, TextBox2.Text)
-        Call AddMeaningLine(Label3, ComboBox1.Text & TextBox3.Text)
-        Call AddMeaningLine(Label5, ComboBox2.Text & " " & TextBox5.Text)
-        Call AddMeaningLine(Label6, TextBox6.Text)
-        Call AddMeaningLine(Label7, TextBox7.Text)
-        Call AddMeaningLine(Label8, TextBox8.Text)
-        Call AddMeaningLine(Label13, TextBox12.Text)
-        Call AddMeaningLine(Label9, TextBox9.Text)
-        Call AddMeaningLine(Label10, TextBox10.Text)
+        RichTextBox5.AppendText(TextBox1.Text)
+        Call AddMeaningLine(Label2, TextBox2.Text, Styled)
+        Call AddMeaningLine(Label3, ComboBox1.Text & TextBox3.Text, Styled)
+        Call AddMeaningLine(Label5, ComboBox2.Text & " " & TextBox5.Text, Styled)
+        Call AddMeaningLine(Label6, TextBox6.Text, Styled)
+        Call AddMeaningLine(Label7, TextBox7.Text, Styled)
+        Call AddMeaningLine(Label8, TextBox8.Text, Styled)
+        Call AddMeaningLine(Label13, TextBox12.Text, Styled)
+        Call AddMeaningLine(Label9, TextBox9.Text, Styled)
+        Call AddMeaningLine(Label10, TextBox10.Text, Styled)
+        For Each Run In Styled
+            RichTextBox5.Select(Run.Item1, Run.Item2)
+            RichTextBox5.SelectionFont = New Font(RichTextBox5.Font, Run.Item3)
+        Next
         RichTextBox5.Select(0, 0)
     End Sub
 
     ''' <summary>
-    ''' Appends one field after its caption. As Label4's note says, text between $s and $e is set in
-    ''' italics and text between %s and %e in bold; the markers themselves are dropped.
+    ''' Appends one field after its caption. As Label4's note says, text between $s and $e goes in
+    ''' italics and text between %s and %e in bold: those runs are noted in Styled, and the markers
+    ''' themselves are dropped.
     ''' </summary>
-    Private Sub AddMeaningLine(ByVal Caption As Label, ByVal Value As String)
+    Private Sub AddMeaningLine(ByVal Caption As Label, ByVal Value As String, ByVal Styled As List(Of Tuple(Of Integer, Integer, FontStyle)))
         Dim Style As FontStyle = FontStyle.Regular
         If Len(VB.Trim(Value)) = 0 Then Exit Sub
-        RichTextBox5.SelectionFont = New Font(RichTextBox5.Font, Style)
-        RichTextBox5.SelectedText = vbLf & Caption.Text & " "
-        For Each Part As String In System.Text.RegularExpressions.Regex.Split(VB.Trim(Value), "(\$s|\$e|%s|%e)")
+        For Each Part As String In System.Text.RegularExpressions.Regex.Split(vbLf & Caption.Text & " " & VB.Trim(Value), "(\$s|\$e|%s|%e)")
             Select Case Part
                 Case "$s"
                     Style = FontStyle.Italic
@@ -125,8 +129,8 @@ Partial Public Class Form1
                 Case "$e", "%e"
                     Style = FontStyle.Regular
                 Case Else
-                    RichTextBox5.SelectionFont = New Font(RichTextBox5.Font, Style)
-                    RichTextBox5.SelectedText = Part
+                    If Style <> FontStyle.Regular Then Styled.Add(Tuple.Create(RichTextBox5.TextLength, Len(Part), Style))
+                    RichTextBox5.AppendText(Part)
             End Select
         Next
     End Sub

@@ -64,7 +64,7 @@ Public Class SelterixSoft
         End If
 
         'Send The Resulting URL To The OS
-        RetVal = ShellExecute(0, "open", EmlAdd, Nothing, Nothing, SW_SHOW)
+        RetVal = ShellExecute(0, "open", EmlAdd, "", "", SW_SHOW)
 
         'Return True If The Result Is Successful
         SendEmail = (RetVal > 32)

@@ -33,7 +33,7 @@ Public Class logo
                 EmlLink = EmlLink & IIf(EmlSubj = "", "?", "&")
                 EmlLink = EmlLink & "body=" & MsgBdy
             End If
-            Res1 = ShellExecute(0, "open", EmlLink, vbNullString, vbNullString, SW_SHOW)
+            Res1 = ShellExecute(0, "open", EmlLink, "", "", SW_SHOW)
             SendEmail = (Res1 = 0)
     End Function
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click

@@ -47,7 +47,7 @@ Public Class userinfo
             SendToLink = SendToLink & IIf(EmlSubj = "", "?", "&") & "body=" & MsgBdy
         End If
         'now run the command
-        Result = ShellExecute(Nothing, "open", SendToLink, Nothing, Nothing, SW_SHOW)
+        Result = ShellExecute(Nothing, "open", SendToLink, "", "", SW_SHOW)
         'if ShellExecute returns 0 (zero) then there were insufficient resources to carry out the action
         SendEmail = (Result = 0)
     End Function
