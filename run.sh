@@ -34,9 +34,9 @@ case "$1" in
     fi
     build tests/Tests.vbproj build/tests
     runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.22.0/tools/nunit3-console.exe"
-    status=0
     xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" build/tests/Tests.dll --inprocess --workers=0 \
-      --noresult --work=build/tests | tee build/tests/summary.txt || status=$?
+      --noresult --work=build/tests | tee build/tests/summary.txt
+    status=${PIPESTATUS[0]}
     sed -n 's/.*Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\).*/\1 passed, \2 failed/p' build/tests/summary.txt
     exit $status
     ;;

@@ -48,7 +48,6 @@ Partial Public Class Form1
         Me.Cursor = Cursors.Default
     End Sub
 
-
     Private SELTERIX_FRM As SelterixSoft
 
     ''' <summary>
@@ -198,7 +197,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The visible items of ContextMenu2 act on the box whose menu it is: the one that has the
-    ''' focus, which a right-click on a box gives it.
+    ''' focus, which a right-click on a box gives it. A read-only box is only copied or selected.
     ''' </summary>
     Private Sub ContextMenu2_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenu2.Popup
         ContextMenu2.SourceControl.Focus()
@@ -206,6 +205,7 @@ Partial Public Class Form1
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click, MenuItem10.Click, MenuItem11.Click, MenuItem12.Click, MenuItem13.Click, MenuItem14.Click
         Dim Box As TextBoxBase = Me.ActiveControl
+        If Box.ReadOnly And sender IsNot MenuItem11 And sender IsNot MenuItem14 Then Exit Sub
         If sender Is MenuItem8 Then Box.Undo()
         If sender Is MenuItem10 Then Box.Cut()
         If sender Is MenuItem11 Then Box.Copy()

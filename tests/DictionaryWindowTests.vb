@@ -100,7 +100,7 @@ Public Class DictionaryWindowTests
     End Sub
 
     <Test>
-    Public Sub RightClickCopyCopiesTheSelectionOfTheClickedBox()
+    Public Sub RightClickCopyCopiesTheSelectionOfTheClickedBoxAndDeleteSparesTheMeanings()
         LookUp("कमल")
         Dictionary.TextBox17.SelectAll()
         Dim Box = Dictionary.RichTextBox5
@@ -108,6 +108,9 @@ Public Class DictionaryWindowTests
         Clipboard.SetText("old")
         Xdo(At(Box, 100, 40) & " click 3 sleep 0.5 mousemove_relative 50 55 click 1")
         Assert.AreEqual("पंकज", Clipboard.GetText())
+        Dim Entry = Box.Text
+        Xdo(At(Box, 100, 40) & " click 3 sleep 0.5 mousemove_relative 50 93 click 1")
+        Assert.AreEqual(Entry, Box.Text, "Delete leaves the read-only meaning box as it is")
     End Sub
 
     <Test>

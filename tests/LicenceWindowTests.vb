@@ -13,15 +13,19 @@ Public Class LicenceWindowTests
     <Test>
     Public Sub ProgramStartsWithTheLicenceWindowAndASecondCopyEndsItself()
         Dim First = StartProgram()
+        Dim Second As Process = Nothing
         Try
-            Dim Search = Process.Start(New ProcessStartInfo("timeout", "60 xdotool search --sync --name ""^Zenbero Hindi ShabdaKosh""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            ' The licence window shows before its Load ends with the check for a second copy.
+            Dim Search = Process.Start(New ProcessStartInfo("timeout", "60 xdotool search --sync --onlyvisible --name ""^Zenbero Hindi ShabdaKosh"" sleep 2") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Search.WaitForExit()
             Assert.AreEqual(0, Search.ExitCode, "the licence window appeared")
-            Dim Second = StartProgram()
+            Second = StartProgram()
             Assert.IsTrue(Second.WaitForExit(60000), "the second copy ended itself")
             Assert.IsFalse(First.HasExited, "the first copy goes on")
         Finally
-            If Not First.HasExited Then First.Kill()
+            For Each Copy In {First, Second}
+                If Copy IsNot Nothing AndAlso Not Copy.HasExited Then Copy.Kill()
+            Next
         End Try
     End Sub
 
