@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices '(To Open A Email ID)
 ''' </summary>
 Public Class SelterixSoft
 
-    Const SW_SHOW As Short = 3
+    Const SW_SHOW As Short = 5
 
     ''' <summary>
     ''' The ANSI entry point is used, so any text in the URL must fit the system code page. The

@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 
 Public Class logo
     Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
-    Private Const SW_SHOW As Short = 3
+    Private Const SW_SHOW As Short = 5
     Dim PRAKAHAR_SOFT As New Form1
     Dim objWMI As New clsWMI
     Dim MSBX_FRM As New WBMBD
@@ -12,8 +12,8 @@ Public Class logo
 
     ''' <summary>
     ''' Builds a mailto: URI and hands it to the shell. For example, "a@b" with subject "Hi" and no
-    ''' body gives "mailto:a@b?subject=Hi". The return value is True only when ShellExecute returns
-    ''' 0.
+    ''' body gives "mailto:a@b?subject=Hi". The return value is True when ShellExecute returns more
+    ''' than 32, its success.
     ''' </summary>
     Public Function SendEmail(ByVal EmailAddress As String, Optional ByRef EmlSubj As String = "", Optional ByRef MsgBdy As String = "") As Boolean
         Dim Res1 As Integer
@@ -34,7 +34,7 @@ Public Class logo
                 EmlLink = EmlLink & "body=" & MsgBdy
             End If
             Res1 = ShellExecute(0, "open", EmlLink, "", "", SW_SHOW)
-            SendEmail = (Res1 = 0)
+            SendEmail = (Res1 > 32)
     End Function
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 

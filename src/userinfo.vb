@@ -15,7 +15,7 @@ Public Class userinfo
      ByVal lpDirectory As String, _
      ByVal nShowCmd As Integer) As Integer
 
-    Const SW_SHOW As Short = 3
+    Const SW_SHOW As Short = 5
 
     ''' <summary>
     ''' Supplies the computer details written in the second half of the file.
@@ -26,7 +26,7 @@ Public Class userinfo
     ''' <summary>
     ''' Builds a mailto link and opens it with the default mail handler. For "a@b" with subject "Hi"
     ''' and body "Text", the link is "mailto:a@b?subject=Hi&amp;body=Text". Subject and body are
-    ''' appended exactly as given. Returns True only when ShellExecute returned 0.
+    ''' appended exactly as given. Returns True when ShellExecute returned more than 32, its success.
     ''' </summary>
     Public Function SendEmail(ByVal EmailAddress As String, Optional ByRef EmlSubj As String = "", Optional ByRef MsgBdy As String = "") As Boolean
         Dim Result As Integer
@@ -49,7 +49,7 @@ Public Class userinfo
         'now run the command
         Result = ShellExecute(Nothing, "open", SendToLink, "", "", SW_SHOW)
         'if ShellExecute returns 0 (zero) then there were insufficient resources to carry out the action
-        SendEmail = (Result = 0)
+        SendEmail = (Result > 32)
     End Function
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
