@@ -188,7 +188,7 @@ L0:
         Button1.Enabled = True
     End Sub
 
-    Private Sub logo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub userinfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ComboBox1.Text = "Please Choose The Software"
         ComboBox1.Items.Add("नगर कोश")
